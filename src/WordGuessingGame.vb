@@ -905,7 +905,7 @@ Public Class WordGuessingGame
             TextBox11.Location = New Point(410, 66)
             TextBox12.Location = New Point(442, 66)
             TextBox13.Location = New Point(474, 66)
-            TextBox14.Location = New Point(505, 66)
+            TextBox14.Location = New Point(506, 66)
             Exit Sub
         End If
 
@@ -1065,6 +1065,8 @@ Public Class WordGuessingGame
         Catch ex As Exception
         End Try
 
+        ' Mono's Application.Exit raises FormClosing again, so the handler is unhooked first.
+        RemoveHandler Me.FormClosing, AddressOf AnyForm_FormClosing
         Application.Exit()
     End Sub
 
