@@ -27,7 +27,7 @@ Public Class GameTests
                 Catch ex As Exception
                     failure = ex
                 Finally
-                    Game.Dispose()
+                    Game?.Dispose()
                 End Try
             End Sub)
         ui.IsBackground = True
@@ -72,6 +72,14 @@ Public Class GameTests
         Next
     End Sub
 
+    ''' <summary>The random word is hidden and shows one empty slot per letter.</summary>
+    Private Sub AssertFreshRound()
+        Dim word As String = Ctl("TextBox0").Text
+        Assert.False(Ctl("TextBox0").Visible)
+        ' SetTexBox shows no slot for the list's one two-letter word.
+        Assert.Equal(If(word.Length < 3, "", New String("_"c, word.Length)), Slots())
+    End Sub
+
     Private Sub AssertLabels(wins As String, losses As String, result As String, tries As String)
         Assert.Equal({wins, losses, result, tries}, {Ctl("Label1").Text, Ctl("Label2").Text, Ctl("Label3").Text, Ctl("Label4").Text})
     End Sub
@@ -83,9 +91,7 @@ Public Class GameTests
                 Dim word As String = Ctl("TextBox0").Text
                 Assert.Equal("Word Guessing Game", Game.Text)
                 Assert.Equal(word.ToUpper, word)
-                Assert.False(Ctl("TextBox0").Visible)
-                ' SetTexBox shows no slot for the list's one two-letter word.
-                Assert.Equal(If(word.Length < 3, "", New String("_"c, word.Length)), Slots())
+                AssertFreshRound()
                 AssertLabels("Wins: 0", "Losses: 0", "", "")
                 AssertKeys(True)
                 Assert.Equal(New Drawing.Point(115, 125), Key("Q"c).Location)
@@ -144,9 +150,7 @@ Public Class GameTests
                 Press("CBDEFGH")
                 Menu("KeyBoardToolStripMenuItem", "KeyBoard1ToolStripMenuItem")
                 CType(Ctl("Button0"), Button).PerformClick()
-                Dim word As String = Ctl("TextBox0").Text
-                Assert.False(Ctl("TextBox0").Visible)
-                Assert.Equal(If(word.Length < 3, "", New String("_"c, word.Length)), Slots())
+                AssertFreshRound()
                 AssertLabels("Wins: 0", "Losses: 1", "", "")
                 AssertKeys(True)
                 Assert.Equal(New Drawing.Point(115, 125), Key("Q"c).Location)
