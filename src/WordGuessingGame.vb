@@ -434,8 +434,9 @@ Public Class WordGuessingGame
             ' that is renamed or moved into a panel comes back as Nothing and the assignment below
             ' throws. Clearing to "" matters because CheckGame treats an empty slot as an
             ' unguessed letter. The designer's "-" would otherwise count as already revealed.
+            ' A hyphen in the word has no key, so its slot shows it from the start.
             Dim txt As TextBox = CType(Me.Controls("TextBox" & i), TextBox)
-            txt.Text = ""
+            txt.Text = If(Mid(TextBox0.Text, i, 1) = "-", "-", "")
         Next
 
         ' Reset Counter back to 0
@@ -672,7 +673,7 @@ Public Class WordGuessingGame
     End Sub
 
     ''' <summary>
-    ''' Shows one slot per letter of TextBox0.Text and sets x to that length. Only lengths 3 to 15
+    ''' Shows one slot per letter of TextBox0.Text and sets x to that length. Only lengths 2 to 15
     ''' are handled. Any other length leaves every slot hidden and x unchanged.
     ''' </summary>
     Public Sub SetTexBox()
@@ -696,6 +697,12 @@ Public Class WordGuessingGame
 
         ' Each block shows the first n slots for a word of n letters. Only one block can match a
         ' given length.
+        If Len(TextBox0.Text) = 2 Then
+            TextBox1.Visible = True
+            TextBox2.Visible = True
+            x = 2
+        End If
+
         If Len(TextBox0.Text) = 3 Then
             TextBox1.Visible = True
             TextBox2.Visible = True
@@ -1038,6 +1045,12 @@ Public Class WordGuessingGame
             TextBox1.Location = New Point(268, 66)
             TextBox2.Location = New Point(300, 66)
             TextBox3.Location = New Point(332, 66)
+            Exit Sub
+        End If
+
+        If Len(TextBox0.Text) = 2 Then
+            TextBox1.Location = New Point(284, 66)
+            TextBox2.Location = New Point(316, 66)
             Exit Sub
         End If
 

@@ -72,12 +72,11 @@ Public Class GameTests
         Next
     End Sub
 
-    ''' <summary>The random word is hidden and shows one empty slot per letter.</summary>
+    ''' <summary>The random word is hidden and shows one empty slot per letter, and any hyphen.</summary>
     Private Sub AssertFreshRound()
         Dim word As String = Ctl("TextBox0").Text
         Assert.False(Ctl("TextBox0").Visible)
-        ' SetTexBox shows no slot for the list's one two-letter word.
-        Assert.Equal(If(word.Length < 3, "", New String("_"c, word.Length)), Slots())
+        Assert.Equal(Text.RegularExpressions.Regex.Replace(word, "[A-Z]", "_"), Slots())
     End Sub
 
     Private Sub AssertLabels(wins As String, losses As String, result As String, tries As String)
@@ -125,6 +124,15 @@ Public Class GameTests
                 AssertLabels("Wins: 1", "Losses: 0", "CORRECT - YOU WIN!", "Incorrect Tries 5")
                 AssertKeys(False)
                 Assert.True(Ctl("TextBox0").Visible)
+                ' No key types a hyphen, so NewGame shows it from the start and the word can be won.
+                Dim words As String() = Game.GetType().GetField("Words1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Game)
+                For i As Integer = 0 To words.Length - 1
+                    words(i) = "long-term"
+                Next
+                CType(Ctl("Button0"), Button).PerformClick()
+                Assert.Equal("____-____", Slots())
+                Press("LONGTERM")
+                AssertLabels("Wins: 2", "Losses: 0", "CORRECT - YOU WIN!", "Incorrect Tries 0")
             End Sub)
     End Sub
 
@@ -227,7 +235,7 @@ Public Class GameTests
     End Sub
 
     ''' <summary>
-    ''' Each length from 3 to 15 has its own block in SetTexBox: n touching slots, 32 px apart on
+    ''' Each length from 2 to 15 has its own block in SetTexBox: n touching slots, 32 px apart on
     ''' y = 66, near the middle (x = 316) of the form. Any other length shows none.
     ''' </summary>
     <Fact>
@@ -237,7 +245,7 @@ Public Class GameTests
                 For n As Integer = 2 To 16
                     Ctl("TextBox0").Text = New String("A"c, n)
                     Game.SetTexBox()
-                    Dim shown As Integer = If(n < 3 Or n > 15, 0, n)
+                    Dim shown As Integer = If(n > 15, 0, n)
                     Assert.Equal(New String("_"c, shown), Slots())
                     For i As Integer = 1 To shown
                         Assert.Equal(New Drawing.Point(Ctl("TextBox1").Left + 32 * (i - 1), 66), Ctl("TextBox" & i).Location)
