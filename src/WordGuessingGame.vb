@@ -411,10 +411,9 @@ Public Class WordGuessingGame
         ' Random Number Generator
         Dim a As Long
         Dim r As New Random
-        ' Random.Next excludes its upper bound, so a runs from 1 to 2960 and index 0 is never
-        ' drawn. The bound must stay below Words1.Length, or the lookup into Words1 throws
-        ' IndexOutOfRangeException.
-        a = r.Next(1, 2961)
+        ' Random.Next excludes its upper bound, so a runs from 1 to the last index of Words1 and
+        ' index 0 is never drawn.
+        a = r.Next(1, Words1.Length)
 
         ' Every new round resets the keyboard to the QWERTY layout, whichever layout was last
         ' chosen from the menu.
