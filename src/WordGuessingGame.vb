@@ -1059,7 +1059,7 @@ Public Class WordGuessingGame
     ''' Plays a closing animation and then ends the application. Each step moves the form 30 px
     ''' right and 30 px down and shrinks it 60 px in each direction.
     ''' </summary>
-    Private Sub AnyForm_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub WordGuessingGame_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Any exception raised during the animation is swallowed, so Application.Exit below still
         ' runs.
         Try
@@ -1078,7 +1078,7 @@ Public Class WordGuessingGame
         End Try
 
         ' Mono's Application.Exit raises FormClosing again, so the handler is unhooked first.
-        RemoveHandler Me.FormClosing, AddressOf AnyForm_FormClosing
+        RemoveHandler Me.FormClosing, AddressOf WordGuessingGame_FormClosing
         Application.Exit()
     End Sub
 
