@@ -8,10 +8,9 @@ Public Class WordGuessingGame
     ' Declare variables
     Public x As Integer
     ''' <summary>
-    ''' Holds the misses in the current round. Nothing assigned to an Integer gives 0, and NewGame
-    ''' resets it each round.
+    ''' Holds the misses in the current round. NewGame resets it each round.
     ''' </summary>
-    Public count As Integer = Nothing
+    Public count As Integer = 0
     ''' <summary>
     ''' Wins and losses are never reset in this class. They accumulate for as long as the form is
     ''' open.
@@ -422,7 +421,7 @@ Public Class WordGuessingGame
         TextBox0.Text = Words1(a)
 
         ' Make Word to Be guessed Capital
-        TextBox0.Text = UCase(TextBox0.text)
+        TextBox0.Text = UCase(TextBox0.Text)
 
         ' Set text box for the number of letters in the word to be guessed
         SetTexBox()
