@@ -6,7 +6,7 @@
 Public Class WordGuessingGame
 
     ' Declare variables
-    Public x As Integer
+    Public slotCount As Integer
     ''' <summary>
     ''' Holds the misses in the current round. NewGame resets it each round.
     ''' </summary>
@@ -671,8 +671,8 @@ Public Class WordGuessingGame
     End Sub
 
     ''' <summary>
-    ''' Shows one slot per letter of TextBox0.Text and sets x to that length. Only lengths 2 to 15
-    ''' are handled. Any other length leaves every slot hidden and x unchanged.
+    ''' Shows one slot per letter of TextBox0.Text and sets slotCount to that length. Only lengths 2
+    ''' to 15 are handled. Any other length leaves every slot hidden and slotCount unchanged.
     ''' </summary>
     Public Sub SetTexBox()
         ' All slots are hidden first, so a shorter word after a longer one does not leave extra
@@ -698,14 +698,14 @@ Public Class WordGuessingGame
         If Len(TextBox0.Text) = 2 Then
             TextBox1.Visible = True
             TextBox2.Visible = True
-            x = 2
+            slotCount = 2
         End If
 
         If Len(TextBox0.Text) = 3 Then
             TextBox1.Visible = True
             TextBox2.Visible = True
             TextBox3.Visible = True
-            x = 3
+            slotCount = 3
         End If
 
         If Len(TextBox0.Text) = 4 Then
@@ -713,7 +713,7 @@ Public Class WordGuessingGame
             TextBox2.Visible = True
             TextBox3.Visible = True
             TextBox4.Visible = True
-            x = 4
+            slotCount = 4
         End If
 
         If Len(TextBox0.Text) = 5 Then
@@ -722,7 +722,7 @@ Public Class WordGuessingGame
             TextBox3.Visible = True
             TextBox4.Visible = True
             TextBox5.Visible = True
-            x = 5
+            slotCount = 5
         End If
 
         If Len(TextBox0.Text) = 6 Then
@@ -732,7 +732,7 @@ Public Class WordGuessingGame
             TextBox4.Visible = True
             TextBox5.Visible = True
             TextBox6.Visible = True
-            x = 6
+            slotCount = 6
         End If
 
         If Len(TextBox0.Text) = 7 Then
@@ -743,7 +743,7 @@ Public Class WordGuessingGame
             TextBox5.Visible = True
             TextBox6.Visible = True
             TextBox7.Visible = True
-            x = 7
+            slotCount = 7
         End If
 
         If Len(TextBox0.Text) = 8 Then
@@ -755,7 +755,7 @@ Public Class WordGuessingGame
             TextBox6.Visible = True
             TextBox7.Visible = True
             TextBox8.Visible = True
-            x = 8
+            slotCount = 8
         End If
 
         If Len(TextBox0.Text) = 9 Then
@@ -768,7 +768,7 @@ Public Class WordGuessingGame
             TextBox7.Visible = True
             TextBox8.Visible = True
             TextBox9.Visible = True
-            x = 9
+            slotCount = 9
         End If
 
         If Len(TextBox0.Text) = 10 Then
@@ -782,7 +782,7 @@ Public Class WordGuessingGame
             TextBox8.Visible = True
             TextBox9.Visible = True
             TextBox10.Visible = True
-            x = 10
+            slotCount = 10
         End If
 
         If Len(TextBox0.Text) = 11 Then
@@ -797,7 +797,7 @@ Public Class WordGuessingGame
             TextBox9.Visible = True
             TextBox10.Visible = True
             TextBox11.Visible = True
-            x = 11
+            slotCount = 11
         End If
 
         If Len(TextBox0.Text) = 12 Then
@@ -813,7 +813,7 @@ Public Class WordGuessingGame
             TextBox10.Visible = True
             TextBox11.Visible = True
             TextBox12.Visible = True
-            x = 12
+            slotCount = 12
         End If
 
         If Len(TextBox0.Text) = 13 Then
@@ -830,7 +830,7 @@ Public Class WordGuessingGame
             TextBox11.Visible = True
             TextBox12.Visible = True
             TextBox13.Visible = True
-            x = 13
+            slotCount = 13
         End If
 
         If Len(TextBox0.Text) = 14 Then
@@ -848,7 +848,7 @@ Public Class WordGuessingGame
             TextBox12.Visible = True
             TextBox13.Visible = True
             TextBox14.Visible = True
-            x = 14
+            slotCount = 14
         End If
 
         If Len(TextBox0.Text) = 15 Then
@@ -867,7 +867,7 @@ Public Class WordGuessingGame
             TextBox13.Visible = True
             TextBox14.Visible = True
             TextBox15.Visible = True
-            x = 15
+            slotCount = 15
         End If
 
 
