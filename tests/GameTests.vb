@@ -19,10 +19,7 @@ Public Class GameTests
                     Game = New Global.WordGuessingGame.WordGuessingGame()
                     Game.Show()
                     Application.DoEvents()
-                    If word IsNot Nothing Then
-                        Ctl("TextBox0").Text = word
-                        Game.SetTexBox()
-                    End If
+                    If word IsNot Nothing Then SetWord(word)
                     body()
                 Catch ex As Exception
                     failure = ex
@@ -35,6 +32,18 @@ Public Class GameTests
         ui.Start()
         Assert.True(ui.Join(20000), "the game did not finish within 20 s")
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Puts word in play as NewGame does: TextBox0, SetTexBox, then empty slots, so no hyphen of
+    ''' the random word stays behind.
+    ''' </summary>
+    Private Sub SetWord(word As String)
+        Ctl("TextBox0").Text = word
+        Game.SetTexBox()
+        For i As Integer = 1 To 15
+            Ctl("TextBox" & i).Text = ""
+        Next
     End Sub
 
     Private Function Ctl(name As String) As Control
@@ -163,8 +172,7 @@ Public Class GameTests
                 AssertKeys(True)
                 Assert.Equal(New Drawing.Point(115, 125), Key("Q"c).Location)
                 ' The misses of the last round are gone: five new ones do not lose.
-                Ctl("TextBox0").Text = "DOG"
-                Game.SetTexBox()
+                SetWord("DOG")
                 Press("ABCEF")
                 AssertLabels("Wins: 0", "Losses: 1", "", "Incorrect Tries 5")
                 Press("H")
@@ -243,8 +251,7 @@ Public Class GameTests
         WithGame(Nothing,
             Sub()
                 For n As Integer = 2 To 16
-                    Ctl("TextBox0").Text = New String("A"c, n)
-                    Game.SetTexBox()
+                    SetWord(New String("A"c, n))
                     Dim shown As Integer = If(n > 15, 0, n)
                     Assert.Equal(New String("_"c, shown), Slots())
                     For i As Integer = 1 To shown
